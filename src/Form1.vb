@@ -8,8 +8,8 @@ Public Class Form1
                 linez.Add(line) 'add each line not adding would just create new pltxt
             Next
         End If
-        Dim LINE1 As String = FURI() 'format lines(get url var from furi func)
-        If String.IsNullOrWhiteSpace(LINE1) Then Exit Sub 'if there is no actual url exit sub
+        Dim lineurl As String = FURI() 'format lines(get url var from furi func)
+        If String.IsNullOrWhiteSpace(lineurl) Then Exit Sub 'if there is no actual url exit sub
 
         Dim linefname As String 'filename
         ' The list line is split on spaces, so a space in the filename would become an extra
@@ -33,14 +33,14 @@ Public Class Form1
         End If
         ' Thumbnail ("tn") is the fallback when none of the first three is checked. Example line:
         ' "vi <id> my*clip.mp4".
-        linez.Add(IIf(RadioButton1.Checked = True, "vi ", IIf(RadioButton2.Checked = True, "pl ", IIf(RadioButton3.Checked = True, "dl ", "tn "))) & LINE1 & " " & linefname) 'add line to lines called linez
+        linez.Add(IIf(RadioButton1.Checked = True, "vi ", IIf(RadioButton2.Checked = True, "pl ", IIf(RadioButton3.Checked = True, "dl ", "tn "))) & lineurl & " " & linefname) 'add line to lines called linez
 
         ' StreamWriter replaces the whole file, which is why the old lines were read into linez
         ' first and are written back ahead of the new one.
         Dim outputStream As New StreamWriter(TextBox2.Text) 'create new instance of streamwriter
         outputStream.NewLine = ControlChars.Lf 'fix newline(write lf instead of crlf)
-        For Each lel As String In linez 'put each line back into the pltxt for writting
-            outputStream.WriteLine(lel)
+        For Each line As String In linez 'put each line back into the pltxt for writting
+            outputStream.WriteLine(line)
         Next
         outputStream.Flush() 'write and empty buffer
         outputStream.Close() 'close file after
